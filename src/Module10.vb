@@ -1,0 +1,4 @@
+Module Module10
+    Public speeddialtitle As String
+
+End Module

@@ -1,0 +1,3 @@
+Module Module6
+
+End Module
