@@ -24,8 +24,6 @@ Module Module11
 
     Public nicknames As String
 
-    Public email As String
-
     Public homeaddressst As String
 
     Public homeaddressct As String

@@ -7,10 +7,6 @@ Module Module3
     ' Boolean Field
     Public userverified As Boolean
 
-    ' Verify user logged in filed, and password
-    ' Boolean Field
-    Public mainpassword As String
-
     ' Verify Current Password
     ' Boolean Field
     Public currentpass As String

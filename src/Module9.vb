@@ -7,9 +7,6 @@ Module Module9
 
     Public backdbfile As String
 
-    ' String entered to look for in the contact database.
-    Public searchstring As String
-
     ' Database name at D database.
     Public dbname As String
 
