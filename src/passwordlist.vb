@@ -166,6 +166,7 @@ Partial Public Class passwordlist
         FileOpen(2, System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData) & "\ContactList_pass.dat", OpenMode.Binary)
 
         Do Until i = passnums
+            wn = "                                                 "
             FileGet(2, Module1.wn, vloc)
             i = i + 1
             vloc = vloc + 150

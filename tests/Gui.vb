@@ -89,7 +89,7 @@ Friend Module Gui
         Return said
     End Function
 
-    ReadOnly Ok As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.OK
+    Friend ReadOnly Ok As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.OK
 
     ''' <summary>Closes every window and the program's open files, as End does.</summary>
     Function Ended(Optional file As String = "ContactList_data.dat") As Byte()
@@ -143,4 +143,20 @@ Friend Module Gui
             Put("ContactList_data.dat", i * 500 + 150 + offsets(n), If(n < fields.Length, fields(n), "").PadRight(widths(n)))
         Next
     End Sub
+
+    ''' <summary>Stores password entries (web address, user name, password, ...) and their count.</summary>
+    Sub Entries(ParamArray fields() As String)
+        Put("ContactList_pass.dat", 10, fields.Length \ 3)
+        For n = 0 To fields.Length - 1
+            Put("ContactList_pass.dat", (n \ 3) * 150 + 20 + {0, 50, 90}(n Mod 3), fields(n).PadRight({50, 40, 40}(n Mod 3)))
+        Next
+    End Sub
+
+    ''' <summary>Opens the password manager from main's menu, as a user does.</summary>
+    Function OpenPasswordManager() As ZaldeLio.passwordlist
+        Header()
+        StartMain().PasswordManagerToolStripMenuItem.PerformClick()
+        Application.DoEvents()
+        Return Forms.passwordlist
+    End Function
 End Module
