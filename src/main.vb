@@ -415,7 +415,7 @@ Public Class main
                         End If
 
                     End If
-                    vloc = vloc + 330
+                    vloc = vloc + 480
                 End While
                 ToolStripProgressBar1.Visible = True
                 ToolStripProgressBar1.Value = 10

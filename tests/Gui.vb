@@ -103,6 +103,10 @@ Friend Module Gui
         Return If(IO.File.Exists(name), IO.File.ReadAllBytes(name), Nothing)
     End Function
 
+    Function Listed(list As ListBox) As String()
+        Return list.Items.Cast(Of Object)().Select(Function(item) item.ToString().Trim()).ToArray()
+    End Function
+
     Function Text(data As Byte(), offset As Integer, length As Integer) As String
         Return Encoding.ASCII.GetString(data, offset - 1, length).TrimEnd()
     End Function

@@ -1,9 +1,5 @@
 Public Class PasswordManagerTests
 
-    Private Shared Function Listed(list As ListBox) As String()
-        Return list.Items.Cast(Of Object)().Select(Function(item) item.ToString().Trim()).ToArray()
-    End Function
-
     Private Shared Sub Fill(manager As ZaldeLio.passwordlist, web As String, user As String, password As String)
         manager.t_webname.Text = web
         manager.b_add.PerformClick()
