@@ -14,7 +14,10 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
         End Sub
 
         Public Sub Print()
-            ' DrawToBitmap gives a blank image under Mono, so the shown pixels are copied instead.
+            ' DrawToBitmap gives a blank image under Mono, so the shown pixels are copied instead, once
+            ' the form has repainted where a closed dialog stood.
+            Form.Refresh()
+            Application.DoEvents()
             Dim area As Rectangle = Form.RectangleToScreen(Form.ClientRectangle)
             Using image As New Bitmap(area.Width, area.Height)
                 Using g As Graphics = Graphics.FromImage(image)
