@@ -79,7 +79,9 @@ Friend Module Gui
                                        seen.Add(dialog)
                                        Dim text = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                        said.Add(dialog.Text & If(text Is Nothing, "", " | " & text.GetValue(dialog)))
-                                       If pending.Count = 0 Then dialog.DialogResult = DialogResult.Cancel Else pending.Dequeue()(dialog)
+                                       Dim reply = If(pending.Count = 0, Sub(f) f.DialogResult = DialogResult.Cancel, pending.Dequeue())
+                                       ' Answered from the window's own loop, so a window that the answer opens is seen too.
+                                       dialog.BeginInvoke(reply, dialog)
                                    End Sub
             timer.Start()
             act()
