@@ -21,6 +21,7 @@ Public Class main
         t_zip.Text = ""
         t_additional.Text = ""
         t_email.Text = ""
+        t_lastname.Enabled = True
     End Sub
 
     Public Sub reload()
@@ -121,12 +122,12 @@ Public Class main
                 vloc = vloc + 20
                 FileGet(1, number, vloc)
                 vloc = vloc + 460
-                If o_last.Checked = True And number.Trim <> "" Then
-                    list1.Items.Add(lastname.Trim & ",  " & firstname.Trim)
+                If o_last.Checked = True Then
+                    If number.Trim <> "" Then list1.Items.Add(lastname.Trim & ",  " & firstname.Trim)
                     secretlist.Items.Add(lastname.Trim & ",  " & firstname.Trim)
                 End If
-                If o_first.Checked = True And number.Trim <> "" Then
-                    list1.Items.Add(firstname.Trim & "  " & lastname.Trim)
+                If o_first.Checked = True Then
+                    If number.Trim <> "" Then list1.Items.Add(firstname.Trim & "  " & lastname.Trim)
                     secretlist.Items.Add(firstname.Trim & "  " & lastname.Trim)
                 End If
             End While
@@ -226,6 +227,7 @@ Public Class main
         If response = 2 Then
 
         ElseIf response = 1 Then
+            FileClose()
             System.IO.File.Delete(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\ContactList_data.dat")
             System.IO.File.Delete(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\ContactList_pass.dat")
             MsgBox("Files deleted. This program must now close.", 64, "Deleted")
@@ -470,12 +472,12 @@ Public Class main
                 FileGet(1, lastname, vloc)
                 vloc = vloc + 20
                 FileGet(1, number, vloc)
-                If o_last.Checked = True And number.Trim <> "" Then
-                    list1.Items.Insert(i, lastname.Trim & ",  " & firstname.Trim)
+                If o_last.Checked = True Then
+                    If number.Trim <> "" Then list1.Items.Add(lastname.Trim & ",  " & firstname.Trim)
                     secretlist.Items.Insert(i, lastname.Trim & ",  " & firstname.Trim)
                 End If
-                If o_first.Checked = True And number.Trim <> "" Then
-                    list1.Items.Insert(i, firstname.Trim & "  " & lastname.Trim)
+                If o_first.Checked = True Then
+                    If number.Trim <> "" Then list1.Items.Add(firstname.Trim & "  " & lastname.Trim)
                     secretlist.Items.Insert(i, firstname.Trim & "  " & lastname.Trim)
                 End If
                 i = i + 1
@@ -505,12 +507,12 @@ Public Class main
                 FileGet(1, lastname, vloc)
                 vloc = vloc + 20
                 FileGet(1, number, vloc)
-                If o_last.Checked = True And number.Trim <> "" Then
-                    list1.Items.Insert(i, lastname.Trim & ",  " & firstname.Trim)
+                If o_last.Checked = True Then
+                    If number.Trim <> "" Then list1.Items.Add(lastname.Trim & ",  " & firstname.Trim)
                     secretlist.Items.Insert(i, lastname.Trim & ",  " & firstname.Trim)
                 End If
-                If o_first.Checked = True And number.Trim <> "" Then
-                    list1.Items.Insert(i, firstname.Trim & "  " & lastname.Trim)
+                If o_first.Checked = True Then
+                    If number.Trim <> "" Then list1.Items.Add(firstname.Trim & "  " & lastname.Trim)
                     secretlist.Items.Insert(i, firstname.Trim & "  " & lastname.Trim)
                 End If
                 i = i + 1
@@ -730,7 +732,7 @@ Public Class main
     End Sub
 
     Public Sub preparefile()
-        temp = New String(" "c, 350)
+        temp = New String(" "c, 360)
         If editing = "adding" Then
             vloc = numofnumbers * 500 + 150
             FilePut(1, temp, vloc)

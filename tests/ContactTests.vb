@@ -106,6 +106,30 @@ Public Class ContactTests
                 main = StartMain()
                 Assert.True(main.o_last.Checked)
                 Assert.Equal({"Jones,  Bob", "Smith,  Alice"}, Listed(main.list1))
+                main.t_name.Text = "King"
+                main.b_add.PerformClick()
+                main.t_firstname.Text = "Carol"
+                main.t_number.Text = "555-0104"
+                Assert.Empty(Answer(Sub() main.b_finished.PerformClick()))
+                Assert.Equal({"Jones,  Bob", "King,  Carol", "Smith,  Alice"}, Listed(main.list1))
+                Assert.True(main.t_lastname.Enabled)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AContactWithNoNumberIsNotListedAndTheOthersShowTheirOwnRecordInEitherOrder()
+        Run(Sub()
+                Header(2)
+                Contact(0, "Alice", "Smith", "")
+                Contact(1, "Bob", "Jones", "555-0101")
+                Dim main = StartMain()
+                Assert.Equal({"Bob  Jones"}, Listed(main.list1))
+                main.list1.SelectedIndex = 0
+                Assert.Equal("Bob", main.t_firstname.Text.Trim())
+                main.o_last.PerformClick()
+                Assert.Equal({"Jones,  Bob"}, Listed(main.list1))
+                main.list1.SelectedIndex = 0
+                Assert.Equal("555-0101", main.t_number.Text.Trim())
             End Sub)
     End Sub
 
