@@ -2,7 +2,7 @@ Public Class passfrm
 
     Private Sub b_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_ok.Click
         Static x As Integer
-        If Module1.mainpassword.Trim = t_password.Text Then
+        If Module1.mainpassword.Trim = t_password.Text.Trim Then
             main.Show()
             Me.Close()
         Else

@@ -21,11 +21,13 @@ Partial Public Class passwordlist
 
     Private Sub BackToMainToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BackToMainToolStripMenuItem.Click
         main.Show()
+        FileClose(2)
         Me.Close()
     End Sub
 
     Private Sub b_exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_exit.Click
         main.Show()
+        FileClose(2)
         Me.Close()
     End Sub
 
@@ -133,6 +135,7 @@ Partial Public Class passwordlist
             Module1.i = 0
             Module1.un = "                                        "
             Module1.up = "                                        "
+            Module1.wn = "                                                 "
             Do Until Module1.temp = secretlist.Text
                 secretlist.SelectedIndex += 1
             Loop

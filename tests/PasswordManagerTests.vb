@@ -44,7 +44,7 @@ Public Class PasswordManagerTests
                 said.AddRange(Answer(Sub() manager.b_save.PerformClick(), Ok))
                 Fill(manager, "shop.example", "", "secret")
                 said.AddRange(Answer(Sub() manager.b_save.PerformClick(), Ok))
-                Fill(manager, "shop.example", "carol", "")
+                Fill(manager, "shop", "carol", "")
                 said.AddRange(Answer(Sub() manager.b_save.PerformClick(), Ok))
                 Fill(manager, "mail.example", "carol", "secret")
                 said.AddRange(Answer(Sub() manager.b_save.PerformClick(), Ok))
@@ -62,6 +62,8 @@ Public Class PasswordManagerTests
         Run(Sub()
                 Entries("mail.example", "ann", "pw1", "bank.example", "bob", "pw2")
                 Dim manager = OpenPasswordManager()
+                Fill(manager, "shop", "", "")
+                Answer(Sub() manager.b_save.PerformClick(), Ok)
                 manager.t_webname.Text = "ma"
                 Assert.Equal("mail.example", manager.list1.Text.Trim())
                 Assert.Equal("mail.example", manager.t_newaddress.Text)
