@@ -12,7 +12,7 @@ Public Class password
 
     Private Sub b_set_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_set.Click
         Module1.mainpassword = "                    "
-        vloc = &H14
+        vloc = 20
         FilePut(1, Module1.mainpassword, vloc)
         Module1.mainpassword = t_password.Text
         If o_no.Checked = True Then
