@@ -290,9 +290,7 @@ Public Class main
             t_address.Text = address
             t_citystate.Text = citystate
             t_zip.Text = zip
-            Dim asdf As String = ""
-            asdf = additional
-            t_additional.Text = asdf.Trim
+            t_additional.Text = additional.Trim
             t_email.Text = email
 
         End If

@@ -50,13 +50,11 @@ Partial Public Class passwordlist
             DrawMenuBar(Me.Handle)
         End If
 
-        Dim test As Boolean
         wn = "                                                  "
 
         FileClose(2)
 
-        test = System.IO.File.Exists(System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData) & "\ContactList_pass.dat")
-        If test = True Then
+        If System.IO.File.Exists(System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData) & "\ContactList_pass.dat") Then
             vloc = 10
 
             FileOpen(2, System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData) & "\ContactList_pass.dat", OpenMode.Binary)
@@ -174,7 +172,6 @@ Partial Public Class passwordlist
             i = i + 1
             vloc = vloc + 150
             If t_newaddress.Text = Module1.wn.Trim And Module1.editing <> "yes" Then
-                conflict = ""
                 conflict = Module1.wn.Trim
 
                 t_newaddress.Text = ""
