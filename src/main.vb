@@ -175,7 +175,7 @@ Public Class main
         ClearTextBoxes()
         temp = t_name.Text.Trim
         If temp = "" Then
-            MsgBox("You attempted to enter an empty space as a name. You must enter a valid name.", 48, "Invalid name")
+            MsgBox("You attempted to enter an empty space as a name. You must enter a valid name.", MsgBoxStyle.Exclamation, "Invalid name")
             t_name.Focus()
         Else
             If registered = False And numofnumbers > 4 Then
@@ -223,14 +223,14 @@ Public Class main
     End Sub
 
     Private Sub b_delnums_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_delnums.Click
-        response = MsgBox("You are about to delete all the data saved by this program. This function cannot be undone. Continue only if you are sure you want to delete all your contact data, username data, and password data you have stored using this program. Click ok to continue, otherwise click cancel", 33 + MsgBoxStyle.Critical, "Delete ALL saved data?")
-        If response = 2 Then
+        response = MsgBox("You are about to delete all the data saved by this program. This function cannot be undone. Continue only if you are sure you want to delete all your contact data, username data, and password data you have stored using this program. Click ok to continue, otherwise click cancel", MsgBoxStyle.OkCancel + MsgBoxStyle.Question + MsgBoxStyle.Critical, "Delete ALL saved data?")
+        If response = MsgBoxResult.Cancel Then
 
-        ElseIf response = 1 Then
+        ElseIf response = MsgBoxResult.Ok Then
             FileClose()
             System.IO.File.Delete(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\ContactList_data.dat")
             System.IO.File.Delete(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\ContactList_pass.dat")
-            MsgBox("Files deleted. This program must now close.", 64, "Deleted")
+            MsgBox("Files deleted. This program must now close.", MsgBoxStyle.Information, "Deleted")
             End
         End If
 
@@ -383,7 +383,7 @@ Public Class main
     Private Sub b_finished_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_finished.Click
         'check for missing data before submittingChanges
         If t_firstname.Text = "" Or t_lastname.Text = "" Or t_number.Text = "" Then
-            MsgBox("The following fields must not be left blank: first name, last name, and number. If you are storing a business name that has no 'last name' then simply use the same name for both first and last names. If you do not know a phone number to a contact you need to store, simply enter ? for number. Deleting a single stored contact is only possible by editing its information; For example, using all ? (question marks) for all fields or simply store another contacts information there.", 64, "Missing Information")
+            MsgBox("The following fields must not be left blank: first name, last name, and number. If you are storing a business name that has no 'last name' then simply use the same name for both first and last names. If you do not know a phone number to a contact you need to store, simply enter ? for number. Deleting a single stored contact is only possible by editing its information; For example, using all ? (question marks) for all fields or simply store another contacts information there.", MsgBoxStyle.Information, "Missing Information")
 
 
         Else
@@ -408,7 +408,7 @@ Public Class main
                             t_lastname.Text = ""
                             t_lastname.Focus()
 
-                            MsgBox("There is already a record '" & fname & " " & lname & "'. If you are trying to store a cell phone contact for " & fname & ", try using something like " & lname & " (cell) for the last name. The same will work fine for fax, work, extension, & etc... The reason you cannot use duplicate entries is because it would cause the search and save functions to work improperly.", 48, "Duplicate entries cause errors! Please fix.")
+                            MsgBox("There is already a record '" & fname & " " & lname & "'. If you are trying to store a cell phone contact for " & fname & ", try using something like " & lname & " (cell) for the last name. The same will work fine for fax, work, extension, & etc... The reason you cannot use duplicate entries is because it would cause the search and save functions to work improperly.", MsgBoxStyle.Exclamation, "Duplicate entries cause errors! Please fix.")
 
                             Exit Sub
 
