@@ -5,7 +5,7 @@ Public Class disclaimer
 
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles r_decline.CheckedChanged
+    Private Sub r_decline_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles r_decline.CheckedChanged
 
     End Sub
 
